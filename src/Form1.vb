@@ -485,6 +485,11 @@ Public Class Form1
         txtOptions.Text = ""
     End Sub
 
+    Public Sub cb_Attach_on_Card_Insert_17_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_Attach_on_Card_Insert_17.MouseLeave
+        txtDesc.Text = ""
+        txtOptions.Text = ""
+    End Sub
+
     Public Sub cb_xD_Door_Support_18_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_xD_Door_Support_18.MouseLeave
         txtDesc.Text = ""
         txtOptions.Text = ""
@@ -506,6 +511,16 @@ Public Class Form1
     End Sub
 
     Public Sub cb_HS_SD_Mode_22_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_HS_SD_Mode_22.MouseLeave
+        txtDesc.Text = ""
+        txtOptions.Text = ""
+    End Sub
+
+    Public Sub cb_Unused_23_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_Unused_23.MouseLeave
+        txtDesc.Text = ""
+        txtOptions.Text = ""
+    End Sub
+
+    Public Sub cb_Unused_24_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_Unused_24.MouseLeave
         txtDesc.Text = ""
         txtOptions.Text = ""
     End Sub
