@@ -5,10 +5,10 @@ Public Class UnicodeConvertor
         Dim counter As Integer
         Dim bytes() As Byte = EncodingType.GetBytes(s)
 
-        ' Encoding.Unicode is little-endian, so even indexes hold each character's low byte; high
-        ' bytes are skipped.
+        ' Encoding.Unicode is little-endian, so even indexes hold each character's low byte and odd
+        ' indexes its high byte; each is written as two hex digits, high byte first.
         For counter = 0 To bytes.Length - 1 Step 2
-            strReturn &= "00" & Hex(bytes.GetValue(counter)).ToString
+            strReturn &= Hex(bytes.GetValue(counter + 1)).PadLeft(2, "0"c) & Hex(bytes.GetValue(counter)).PadLeft(2, "0"c)
         Next
 
         Return strReturn
