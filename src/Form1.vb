@@ -3,7 +3,7 @@
 ''' it, and typing two hex digits into a field pushes that byte back into the boxes. The number at
 ''' the end of many check box names is the bit's one-based position across all bytes: (byte - 1) * 8
 ''' + bit + 1. For example, cb_Get_Status_12 is byte 2, bit 3. New check boxes must be wired into
-''' Update_Attribute_Bytes, Update_Check_Boxes, MixedControls_Click and Select_Chip together.
+''' Update_Attribute_Bytes, Update_Check_Boxes, MixedControls_CheckedChanged and Select_Chip together.
 ''' </summary>
 Public Class Form1
 
@@ -196,7 +196,7 @@ Public Class Form1
     ''' and the hex value. A box missing from this list would still be read by
     ''' Update_Attribute_Bytes, but toggling it alone would not refresh the display.
     ''' </summary>
-    Private Sub MixedControls_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_NAND_Slow_Timing.CheckedChanged, cb_Make_NAND_Removable_Device.CheckedChanged, cb_GPIO5_SD_Card_Insert.CheckedChanged, cb_Report_iSerial_Zero.CheckedChanged, _
+    Private Sub MixedControls_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_NAND_Slow_Timing.CheckedChanged, cb_Make_NAND_Removable_Device.CheckedChanged, cb_GPIO5_SD_Card_Insert.CheckedChanged, cb_Report_iSerial_Zero.CheckedChanged, _
         cb_CF_PIO_Zero_Mode.CheckedChanged, cb_NAND_Idle_Proc.CheckedChanged, cb_SM_CIS_Ignore.CheckedChanged, _
         cb_1bitecc_15.CheckedChanged, cb_Common_LED_14.CheckedChanged, cb_USB_Version_13.CheckedChanged, cb_Get_Status_12.CheckedChanged, cb_Skip_Page_Byte_16.CheckedChanged, _
         cb_Attach_on_Card_Insert_17.CheckedChanged, cb_xD_Door_Support_18.CheckedChanged, cb_LUN_Power_Config_19.CheckedChanged, cb_Variable_PID_20.CheckedChanged, cb_Use_Internal_FET_21.CheckedChanged, _
