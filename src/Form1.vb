@@ -150,7 +150,7 @@ Public Class Form1
         attribBYTE3 = CByte(Val("&H" & txtB3.Text))
         ' txtB4 is never read. A value typed into it changes no check box and is reset to "00" by
         ' the next Update_Attribute_Bytes.
-        attribBYTE4 = CByte(0)
+        attribBYTE4 = 0
 
 
         ' BYTE 1
